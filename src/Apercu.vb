@@ -248,6 +248,9 @@ Public Class Apercu
         Dim p As Boolean = True
         ' Cancelling the dialog prints nothing.
         If resultat = DialogResult.OK Then
+            ' Under Mono the preview control leaves its own controller on the document, which
+            ' would draw the page again into the preview; the standard one sends it to the printer.
+            PrintDocumentfichier.PrintController = New Printing.StandardPrintController()
             PrintDocumentfichier.Print()
         End If
 
