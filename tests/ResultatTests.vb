@@ -111,6 +111,19 @@ Public Class ResultatTests
         Assert.True(encre(300, 66, 260))
         Assert.All(Enumerable.Range(0, 23), Sub(ligne) Assert.True(encre(530, 152 + 25 * ligne, 110), "ligne " & ligne))
     End Sub
+    <Fact>
+    Public Sub LancerLeCalcul_SansCnss_NeRetientNiNeDeduitDeCnss()
+        SaisirA()
+        saisie.CheckBoxSansCnss.Checked = True
+        saisie.ButtonLancerCalcul.PerformClick()
+
+        Dim resultat = MIRORIO.My.Forms.FormResultat
+        Assert.Equal("0", resultat.TextBoxRCCnssCalcule.Text)
+        Assert.Equal("0", resultat.TextBoxRCCnssAPayer.Text)
+        Assert.Equal(resultat.TextBoxRCRemunerationTotale.Text, resultat.TextBoxRCSalaireBrut.Text)
+        Assert.Equal(150000, CInt(resultat.TextBoxRCSalaireEnArgent.Text) - CInt(resultat.TextBoxRCIutsNet.Text))
+    End Sub
+
     Private Shared Function TravauxImprimes() As Integer
         Return Commande("lpstat", "-W completed -o").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length
     End Function
