@@ -68,6 +68,7 @@ Public Class ResultatTests
         Assert.Same(resultat, MIRORIO.My.Forms.FormResultat)
         Assert.Equal(FiguresB, FiguresAffichees())
     End Sub
+
     <Theory>
     <InlineData(Nothing, "150000")>
     <InlineData("NON", "0")>
@@ -111,6 +112,7 @@ Public Class ResultatTests
         Assert.True(encre(300, 66, 260))
         Assert.All(Enumerable.Range(0, 23), Sub(ligne) Assert.True(encre(530, 152 + 25 * ligne, 110), "ligne " & ligne))
     End Sub
+
     <Fact>
     Public Sub LancerLeCalcul_SansCnss_NeRetientNiNeDeduitDeCnss()
         SaisirA()

@@ -88,6 +88,7 @@ Public Class SaisieTests
         Assert.Null(FermerDialogue("OK", Sub() saisie.TextBoxNomEmploye.Focus()))
         Assert.Equal("2500", saisie.TextBoxSurSalaire.Text)
     End Sub
+
     <Fact>
     Public Sub Quitter_TermineLeProgramme()
         ' The program as it is started, from the folder that holds it with its libraries.
