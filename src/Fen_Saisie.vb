@@ -107,6 +107,8 @@ Public Class Fen_Saisie
         Else
             LabelFraisReelsExposes.Hide()
             TextBoxFraisReelsExposes.Hide()
+            ' A hidden amount no longer counts in the calculation.
+            TextBoxFraisReelsExposes.Text = 0
 
         End If
 
@@ -126,6 +128,8 @@ Public Class Fen_Saisie
         Else
             LabelDomesticites.Hide()
             TextBoxDomesticites.Hide()
+            ' A hidden amount no longer counts in the calculation.
+            TextBoxDomesticites.Text = 0
 
         End If
 

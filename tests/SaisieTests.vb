@@ -61,9 +61,11 @@ Public Class SaisieTests
             Assert.True(cas.Item3.Visible)
             Assert.Equal("0", cas.Item2.Text)
 
+            cas.Item2.Text = "1234"
             cas.Item1.Checked = False
             Assert.False(cas.Item2.Visible)
             Assert.False(cas.Item3.Visible)
+            Assert.Equal("0", cas.Item2.Text)
         Next
     End Sub
 
