@@ -575,6 +575,20 @@ Public Class Fen_Saisie
     End Sub
 
 
+    Public Sub TextBoxSalaireNet_Leave(sender As Object, e As EventArgs) Handles TextBoxSalaireNet.Leave
+
+        'On vereifie que la valeur saisie par l'utilisateur est bien un chiffre
+        'On ne permet pas la saisie d'une chaine de caractere
+
+
+        If IsNumeric(TextBoxSalaireNet.Text) = False Or TextBoxSalaireNet.Text = "" Then
+            MsgBox("Valeur non numérique ! Veuillez saisir une valeur numérique",
+                    MsgBoxStyle.OkOnly, "Message d'erreur")
+            TextBoxSalaireNet.Text = 0
+        End If
+
+    End Sub
+
     Public Sub TextBoxSurSalaire_Leave(sender As Object, e As EventArgs) Handles TextBoxSurSalaire.Leave
 
         'On vereifie que la valeur saisie par l'utilisateur est bien un chiffre

@@ -74,8 +74,7 @@ Public Class SaisieTests
         saisie.Show()
         saisie.CheckBoxAjoutFraisReels.Checked = True
         saisie.CheckBoxAjoutDomesticites.Checked = True
-        ' The net salary has no check of its own on leaving: Lancer le calcul checks it.
-        For Each boite In MontantsAZero().Skip(1)
+        For Each boite In MontantsAZero()
             For Each valeur In {"abc", ""}
                 boite.Focus()
                 boite.Text = valeur
