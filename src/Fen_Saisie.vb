@@ -208,9 +208,11 @@ Public Class Fen_Saisie
         Else
 
             ' Search loop: each pass raises the base salary by 1 and recomputes the whole payroll,
-            ' so the first candidate is 1001. It stops only when the computed net equals the
-            ' entered net exactly. Every input is reread on each pass, and the fields keep the
-            ' values of the matching pass when FormResultat is shown.
+            ' so the first candidate is 1001. It stops when the computed net equals the entered
+            ' net exactly, or once the computed net is 100 above it: when the taxable salary
+            ' steps up by 100, the net falls back by at most the tax on that step, 25, so a net
+            ' passed by 100 is never met again. Every input is reread on each pass, and the
+            ' fields keep the values of the matching pass when FormResultat is shown.
             Do
 
 
@@ -481,10 +483,15 @@ Public Class Fen_Saisie
                 'Convertir directement la valeur saisie par l'utilisateur en Entiee
                 SalaireNetDonne = TextBoxSalaireNet.Text
 
-            Loop While Not (SalaireNetCalcule = SalaireNetDonne)
+            Loop While Not (SalaireNetCalcule = SalaireNetDonne) And SalaireNetCalcule < SalaireNetDonne + 100
+            Me.Cursor = Cursors.Default
 
-            'Afficher la fenetre des resultats
-            FormResultat.Show()
+            If SalaireNetCalcule = SalaireNetDonne Then
+                'Afficher la fenetre des resultats
+                FormResultat.Show()
+            Else
+                MsgBox("Aucun salaire de base ne donne ce salaire net", vbInformation, "Erreur Salaire net")
+            End If
 
         End If
 

@@ -80,6 +80,15 @@ Public Class ResultatTests
         Assert.DoesNotContain(Application.OpenForms.OfType(Of FormResultat)(), Function(f) f.Visible)
     End Sub
 
+    <Fact>
+    Public Sub LancerLeCalcul_SalaireNetSousLesIndemnites_MontreLeMessageSansResultats()
+        SaisirB()
+        saisie.TextBoxSalaireNet.Text = "100000"
+
+        Assert.Equal("Erreur Salaire net", FermerDialogue("OK", AddressOf saisie.ButtonLancerCalcul.PerformClick))
+        Assert.DoesNotContain(Application.OpenForms.OfType(Of FormResultat)(), Function(f) f.Visible)
+    End Sub
+
     ''' <summary>Searches A and opens the preview from the results form.</summary>
     Private Function OuvrirApercu() As Apercu
         SaisirA()
