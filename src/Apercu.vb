@@ -238,6 +238,12 @@ Public Class Apercu
         ' The spooler reads DocumentName when a job starts, so setting it during PrintPage only
         ' applies to later jobs. The preview render sets it before Imprimer prints.
         PrintDocumentfichier.DocumentName = "Resultat De " + Fen_Saisie.NomEmploye
+
+        FontRec2.Dispose()
+        FontRec48.Dispose()
+        font.Dispose()
+        sf.Dispose()
+        sfv.Dispose()
     End Sub
     ''' <summary>
     ''' The dialog's Document is PrintDocumentfichier, so the printer and settings the user picks
