@@ -6,7 +6,7 @@ Public Class Apercu
     ''' what those forms hold at that moment. Coordinates are in hundredths of an inch, the default
     ''' page unit when printing.
     ''' </summary>
-    Public Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumentfichier.PrintPage
+    Public Sub PrintDocumentfichier_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumentfichier.PrintPage
 
         ' declaration du format et des marges pour les differents elements à tracer sous forme de rectangle 
 
