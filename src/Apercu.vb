@@ -96,13 +96,10 @@ Public Class Apercu
         ' NoClip lets text that is larger than its rectangle draw past the edge instead of being
         ' cut off.
         Dim sf As New StringFormat(StringFormatFlags.NoClip)
-        Dim sfv As New StringFormat(sf)
 
         ' Values and the title are centred horizontally and placed at the top of their rectangle.
         sf.LineAlignment = StringAlignment.Near
         sf.Alignment = StringAlignment.Center
-        sfv.LineAlignment = StringAlignment.Center
-        sfv.Alignment = StringAlignment.Far
 
         ' affectation des valeurs aux entetes fixes et variables
         e.Graphics.DrawRectangle(Pens.Black, Rechangle1)
@@ -243,7 +240,6 @@ Public Class Apercu
         FontRec48.Dispose()
         font.Dispose()
         sf.Dispose()
-        sfv.Dispose()
     End Sub
     ''' <summary>
     ''' The dialog's Document is PrintDocumentfichier, so the printer and settings the user picks
@@ -251,7 +247,6 @@ Public Class Apercu
     ''' </summary>
     Public Sub Imprimer_Click(sender As Object, e As EventArgs) Handles Imprimer.Click
         Dim resultat As DialogResult = PrintDialogFichier.ShowDialog()
-        Dim p As Boolean = True
         ' Cancelling the dialog prints nothing.
         If resultat = DialogResult.OK Then
             ' Under Mono the preview control leaves its own controller on the document, which
